@@ -28,7 +28,7 @@ Partial Class Form1
         Me.g1 = New System.Windows.Forms.PictureBox()
         Me.g2 = New System.Windows.Forms.PictureBox()
         Me.PictureBox4 = New System.Windows.Forms.PictureBox()
-        Me.aborto = New System.Windows.Forms.PictureBox()
+        Me.pelota = New System.Windows.Forms.PictureBox()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -36,7 +36,7 @@ Partial Class Form1
         CType(Me.g1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.g2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.aborto, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pelota, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'PictureBox1
@@ -76,14 +76,14 @@ Partial Class Form1
         Me.PictureBox4.TabIndex = 2
         Me.PictureBox4.TabStop = False
         '
-        'aborto
+        'pelota
         '
-        Me.aborto.BackColor = System.Drawing.Color.White
-        Me.aborto.Location = New System.Drawing.Point(413, 221)
-        Me.aborto.Name = "aborto"
-        Me.aborto.Size = New System.Drawing.Size(20, 20)
-        Me.aborto.TabIndex = 3
-        Me.aborto.TabStop = False
+        Me.pelota.BackColor = System.Drawing.Color.White
+        Me.pelota.Location = New System.Drawing.Point(413, 221)
+        Me.pelota.Name = "pelota"
+        Me.pelota.Size = New System.Drawing.Size(20, 20)
+        Me.pelota.TabIndex = 3
+        Me.pelota.TabStop = False
         '
         'Timer1
         '
@@ -120,7 +120,7 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(856, 506)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.aborto)
+        Me.Controls.Add(Me.pelota)
         Me.Controls.Add(Me.g2)
         Me.Controls.Add(Me.g1)
         Me.Controls.Add(Me.PictureBox1)
@@ -132,7 +132,7 @@ Partial Class Form1
         CType(Me.g1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.g2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.aborto, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pelota, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -142,7 +142,7 @@ Partial Class Form1
     Friend WithEvents g1 As System.Windows.Forms.PictureBox
     Friend WithEvents g2 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
-    Friend WithEvents aborto As System.Windows.Forms.PictureBox
+    Friend WithEvents pelota As System.Windows.Forms.PictureBox
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label

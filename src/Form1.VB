@@ -45,30 +45,30 @@ Public Class Form1
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
         'Punto choca techo, se invierte el vector.
-        If aborto.Top < 17 Then
+        If pelota.Top < 17 Then
             alto = -alto
-        ElseIf aborto.Top > 470 Then  'Punto choca suelo se invierte el vector
+        ElseIf pelota.Top > 470 Then  'Punto choca suelo se invierte el vector
             alto = -alto
-        ElseIf ((aborto.Left >= 797) And (aborto.Top >= g2.Top - 10) And (aborto.Top <= g2.Top + g2.Height)) And (aborto.Left < 802) Then 'Rebota en la barra derecha g2 y se invierte su vector.
+        ElseIf ((pelota.Left >= 797) And (pelota.Top >= g2.Top - 10) And (pelota.Top <= g2.Top + g2.Height)) And (pelota.Left < 802) Then 'Rebota en la barra derecha g2 y se invierte su vector.
             lato = -lato
 
-        ElseIf ((aborto.Left <= 46) And (aborto.Top >= g1.Top - 10) And (aborto.Top <= g1.Top + g1.Height)) And (aborto.Left > 40) Then 'Rebota en la barra izquierda g1 y se invierte su vector.
+        ElseIf ((pelota.Left <= 46) And (pelota.Top >= g1.Top - 10) And (pelota.Top <= g1.Top + g1.Height)) And (pelota.Left > 40) Then 'Rebota en la barra izquierda g1 y se invierte su vector.
             lato = -lato
 
-        ElseIf aborto.Left < 13 Then  'Punto choca d.iz. tablero, se vuelve al centro y suma 1 jugador derecha.
-            aborto.Location = New Point(400, 200)
+        ElseIf pelota.Left < 13 Then  'Punto choca d.iz. tablero, se vuelve al centro y suma 1 jugador derecha.
+            pelota.Location = New Point(400, 200)
             p2 = p2 + 1
             Label2.Text = p2
 
-        ElseIf aborto.Left > 824 Then
-            aborto.Location = New Point(400, 200)
+        ElseIf pelota.Left > 824 Then
+            pelota.Location = New Point(400, 200)
             p1 = p1 + 1      'Punto choca der. tablero, se vuelve al centro y suma 1 al jugador izquierda.
             Label1.Text = p1
 
         End If
         'Punto no choca con nada, sigue.
-        aborto.Top = aborto.Top + alto
-        aborto.Left = aborto.Left + lato
+        pelota.Top = pelota.Top + alto
+        pelota.Left = pelota.Left + lato
 
     End Sub
 End Class

@@ -30,7 +30,7 @@ Public Class Form1Tests
 
     'Places the ball with its step (lato, alto) and lets Timer1 tick once
     Private Sub Tick(left As Integer, top As Integer, lato As Integer, alto As Integer)
-        Item("aborto").Location = New Point(left, top)
+        Item("pelota").Location = New Point(left, top)
         form.GetType().GetField("lato", Hidden).SetValue(form, lato)
         form.GetType().GetField("alto", Hidden).SetValue(form, alto)
         Dim timer As Timer = form.GetType().GetProperty("Timer1", Hidden).GetValue(form)
@@ -74,24 +74,24 @@ Public Class Form1Tests
     <Fact>
     Public Sub ATickMovesTheBall()
         Tick(400, 200, 3, 2)
-        Assert.Equal(New Point(403, 202), Item("aborto").Location)
+        Assert.Equal(New Point(403, 202), Item("pelota").Location)
     End Sub
 
     <Fact>
     Public Sub BallTurnsAtTopAndBottomWalls()
         Tick(400, 10, 3, -4)
-        Assert.Equal(New Point(403, 14), Item("aborto").Location)
+        Assert.Equal(New Point(403, 14), Item("pelota").Location)
         Tick(400, 475, 3, 4)
-        Assert.Equal(New Point(403, 471), Item("aborto").Location)
+        Assert.Equal(New Point(403, 471), Item("pelota").Location)
     End Sub
 
     <Fact>
     Public Sub BallTurnsAtEachPaddleWhereItIsDrawn()
         Dim g1 As Control = Item("g1"), g2 As Control = Item("g2")
         Tick(g1.Right, g1.Top, -3, 0)
-        Assert.Equal(g1.Right + 3, Item("aborto").Left)
+        Assert.Equal(g1.Right + 3, Item("pelota").Left)
         Tick(g2.Left - 10, g2.Top, 3, 0)
-        Assert.Equal(g2.Left - 13, Item("aborto").Left)
+        Assert.Equal(g2.Left - 13, Item("pelota").Left)
     End Sub
 
     <Fact>
@@ -99,9 +99,9 @@ Public Class Form1Tests
         Tick(10, 200, -3, 2)
         Assert.Equal("1", Item("Label2").Text)
         Assert.Equal("0", Item("Label1").Text)
-        Assert.Equal(New Point(397, 202), Item("aborto").Location)
+        Assert.Equal(New Point(397, 202), Item("pelota").Location)
         Tick(830, 200, 3, 2)
         Assert.Equal("1", Item("Label1").Text)
-        Assert.Equal(New Point(403, 202), Item("aborto").Location)
+        Assert.Equal(New Point(403, 202), Item("pelota").Location)
     End Sub
 End Class
